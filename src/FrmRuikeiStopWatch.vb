@@ -45,7 +45,7 @@ Public Class FrmRuikeiStopWatch
         ' Asks only while an interval is running; Cancel sets e.Cancel so the form stays open and
         ' timing goes on.
         If MsgBoxResult.Cancel = MsgBox("終了しますか？", _
-                MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, Me.Text) Then
+                MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, Me.Text) Then
             e.Cancel = True
             Exit Sub
         End If

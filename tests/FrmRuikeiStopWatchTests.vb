@@ -139,10 +139,16 @@ Public Class FrmRuikeiStopWatchTests
     <Fact>
     Public Sub Exit_ClosesWhileIdleAndAsksWhileTiming()
         ' While timing, Cancel on the question keeps the window open and timing on.
+        ' Mono's message box keeps the kind of its icon in alert_type.
         mfrm.BtnstartStop.PerformClick()
-        Dim fncAsked = FncAnswer(Of Form)(Sub(frm) frm.DialogResult = DialogResult.Cancel)
+        Dim strIcon As String = Nothing
+        Dim fncAsked = FncAnswer(Of Form)(Sub(frm)
+                                              strIcon = frm.GetType().GetField("alert_type", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm).ToString()
+                                              frm.DialogResult = DialogResult.Cancel
+                                          End Sub)
         mfrm.MenuItem終了.PerformClick()
         Assert.True(fncAsked())
+        Assert.Equal("Question", strIcon)
         Assert.True(mfrm.Visible)
         Assert.Equal("ストップ", mfrm.BtnstartStop.Text)
 
