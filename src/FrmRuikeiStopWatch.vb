@@ -122,7 +122,7 @@ Public Class FrmRuikeiStopWatch
     ''' the next stop.
     ''' </summary>
     Private Sub SubClear()
-        mRuikeiLength = New TimeSpan(0L)
+        mRuikeiLength = TimeSpan.Zero
         mdec計測回数 = 0
         lbl経過時間.Text = String.Empty
         lbl累計時間.Text = String.Empty
